@@ -175,6 +175,7 @@ Public Class FRM_MAIN
     End Sub
     Private Sub wc_UploadFileCompleted(ByVal sender As Object, ByVal e As System.Net.UploadFileCompletedEventArgs)
         Try
+            InviaMailConferma(CStr(e.UserState))
             If WinRarEsiste = True AndAlso CStr(e.UserState).StartsWith(Path.GetTempPath() + "\backup") Then
                 Try
                     File.Delete(CStr(e.UserState))
