@@ -15,7 +15,7 @@ fi
 grep -q 'e-share.contoso.example' /etc/hosts || echo '127.0.0.1 e-share.contoso.example mail2.contoso.example' >> /etc/hosts
 
 for p in src stubs/EShare stubs/WinRAR; do
-  dotnet build "$root/$p" -nologo -v q -clp:ErrorsOnly
+  dotnet build "$root/$p" -nologo -v q
 done
 
 up() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }

@@ -1,0 +1,137 @@
+' Aggiungi, Rimuovi, Invia without WinRAR, Esci and the mails to support, through FRM_MAIN signed in as C001.
+Public Class InviaTests
+
+    Friend Shared Sub Aggiungi(ByVal u As Utente, ByVal main As FRM_MAIN, ByVal files() As String)
+        u.ScegliFiles(files)
+        main.btnSfoglia.PerformClick()
+    End Sub
+
+    Friend Shared Function Inviato(ByVal file As String) As String
+        Return Path.Combine(Utente.CartellaSito, "C001", "Backup", Path.GetFileName(file))
+    End Function
+
+    <Fact>
+    Sub Aggiungi_mette_in_lista_piu_files()
+        Using u As New Utente()
+            Dim main As FRM_MAIN = u.Avvia()
+            Dim files() As String = Utente.NuoviFiles(300, 5000)
+            Aggiungi(u, main, files)
+
+            Dim righe = main.lsFiles.Items.Cast(Of ListViewItem)().Select(Function(r) r.SubItems(0).Text + "|" + r.SubItems(1).Text + "|" + r.SubItems(2).Text)
+            Dim attese = files.Select(Function(f) Path.GetFileName(f) + "|" + CStr(Utente.Chiama(main, "GetDimensioneFile", New FileInfo(f).Length)) + "|" + f)
+            Assert.Equal(attese.OrderBy(Function(r) r), righe.OrderBy(Function(r) r))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Rimuovi_toglie_solo_le_righe_scelte()
+        Using u As New Utente()
+            Dim main As FRM_MAIN = u.Avvia()
+            Dim files() As String = Utente.NuoviFiles(10, 20, 30)
+            Aggiungi(u, main, files)
+            For Each riga As ListViewItem In main.lsFiles.Items
+                riga.Selected = riga.SubItems(2).Text <> files(1)
+            Next
+
+            main.btnRimuovi.PerformClick()
+
+            Assert.Equal(files(1), main.lsFiles.Items.Cast(Of ListViewItem)().Single().SubItems(2).Text)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(False, True, "Aggiungere almeno un file da inviare", "Non hai acconsentito")>
+    <InlineData(True, False, "Non hai acconsentito all'invio degli archivi", "Aggiungere almeno")>
+    Sub Invia_senza_file_o_consenso_segnala_e_non_manda(ByVal conFile As Boolean, ByVal acconsento As Boolean, ByVal mancante As String, ByVal presente As String)
+        Using u As New Utente()
+            Dim main As FRM_MAIN = u.Avvia()
+            Dim files() As String = Utente.NuoviFiles(100)
+            If conFile Then Aggiungi(u, main, files)
+            main.rbAcconsento.Checked = acconsento
+            u.Rispondi(DialogResult.OK)
+
+            main.btnInvia.PerformClick()
+
+            Assert.StartsWith("INVIA; Errore: ", u.Messaggi.Single())
+            Assert.Contains(mancante, u.Messaggi.Single())
+            Assert.DoesNotContain(presente, u.Messaggi.Single())
+            Assert.Contains(mancante, u.Posta("INVIA ARCHIVI ERRORE: INVIA").Single())
+            Assert.False(File.Exists(Inviato(files(0))))
+            Assert.True(main.btnInvia.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Invia_senza_WinRAR_manda_ogni_file_e_avvisa_il_supporto()
+        Using u As New Utente()
+            Dim main As FRM_MAIN = u.Avvia()
+            Dim files() As String = Utente.NuoviFiles(70000, 1500)
+            Aggiungi(u, main, files)
+            main.rbAcconsento.Checked = True
+            u.Rispondi(DialogResult.OK)
+            u.Rispondi(DialogResult.OK)
+
+            main.btnInvia.PerformClick()
+            u.Attendi(Function() main.LabelInfo.Text = "Pronto")
+
+            Assert.Contains("non è stata rilevata la presenza di WinRar", u.Messaggi(0))
+            Assert.Equal("Invio files completato correttamente", u.Messaggi(1))
+            Assert.Empty(main.lsFiles.Items)
+            Assert.True(main.btnInvia.Enabled AndAlso main.btnRimuovi.Enabled AndAlso main.btnSfoglia.Enabled)
+            Dim mail As List(Of String) = u.Posta("SITO E-SHARE - Upload File")
+            For Each f As String In files
+                Assert.Equal(File.ReadAllBytes(f), File.ReadAllBytes(Inviato(f)))
+                Dim nome As String = Path.GetFileName(f)
+                Dim corpo As String = mail.Single(Function(m) m.Contains("'" + nome + "'"))
+                Assert.Contains("Il cliente Rossi Ufficio S.r.l. ha caricato il file", corpo)
+                Assert.Contains(("\\e-share.contoso.example\orig_files\C001\Backup\" + nome).Replace(" ", "%20"), corpo)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Invia_annullato_non_manda_nulla()
+        Using u As New Utente()
+            Dim main As FRM_MAIN = u.Avvia()
+            Dim files() As String = Utente.NuoviFiles(100)
+            Aggiungi(u, main, files)
+            main.rbAcconsento.Checked = True
+            u.Rispondi(DialogResult.Cancel)
+
+            main.btnInvia.PerformClick()
+
+            Assert.Single(u.Messaggi)
+            Assert.Single(main.lsFiles.Items)
+            Assert.False(File.Exists(Inviato(files(0))))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Esci_chiude_il_programma()
+        Using u As New Utente()
+            Dim main As FRM_MAIN = u.Avvia()
+            main.btnEsci.PerformClick()
+            Assert.True(main.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub GetDimensioneFile_scrive_byte_KB_e_MB()
+        Dim cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
+        Try
+            Using main As New FRM_MAIN()
+                Dim dimensione = Function(n As Long) CStr(Utente.Chiama(main, "GetDimensioneFile", n))
+                Assert.Equal("0 byte", dimensione(0))
+                Assert.Equal("1.024 byte", dimensione(1024))
+                Assert.Equal("1,00 KB", dimensione(1025))
+                Assert.Equal("1.000,00 KB", dimensione(1024000))
+                Assert.Equal("1,00 MB", dimensione(1024001))
+                Assert.Equal("2,50 MB", dimensione(2560000))
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
+
+End Class
