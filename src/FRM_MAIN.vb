@@ -67,6 +67,7 @@ Public Class FRM_MAIN
             Else
                 Me.Close()
             End If
+            l.Dispose()
         Catch ex As Exception
             GeneratoErrore("FRM_MAIN_Load", ex, False)
         End Try

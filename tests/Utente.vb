@@ -13,7 +13,6 @@ Friend Class Utente
     Public ReadOnly Messaggi As New List(Of String)
     Public ReadOnly Inizio As DateTime = DateTime.Now
     Private ReadOnly passi As New Queue(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
-    Private ReadOnly dialoghi As New List(Of Form)
     Private inCorso As Boolean
     Private WithEvents timer As New Windows.Forms.Timer With {.Interval = 50}
 
@@ -54,10 +53,7 @@ Friend Class Utente
     End Sub
 
     Private Sub Passo(ByVal dialogo As Func(Of Form, Boolean), ByVal azione As Action(Of Form))
-        passi.Enqueue(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(dialogo, Sub(f)
-                                                                                             dialoghi.Add(f)
-                                                                                             azione(f)
-                                                                                         End Sub))
+        passi.Enqueue(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(dialogo, azione))
     End Sub
 
     Sub Accedi(ByVal codice As String, ByVal password As String)
@@ -166,12 +162,11 @@ Friend Class Utente
 
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Dispose()
-        'Mono: un dialogo lasciato al finalizzatore tocca la maschera che lo possedeva, ormai chiusa
-        For Each f As Form In dialoghi
-            f.Dispose()
-        Next
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
+        'Un errore nei finalizzatori delle maschere lasciate dal programma fa cadere il test che le ha lasciate
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 End Class
