@@ -6,6 +6,24 @@ Public Class InviaTests
         main.btnSfoglia.PerformClick()
     End Sub
 
+    'Accesso come C001, i files in lista, "Acconsento" scelto
+    Friend Shared Function Pronto(ByVal u As Utente, ByVal files() As String) As FRM_MAIN
+        Dim main As FRM_MAIN = u.Avvia()
+        Aggiungi(u, main, files)
+        main.rbAcconsento.Checked = True
+        Return main
+    End Function
+
+    'Invia, OK alla domanda, fino al messaggio di fine con la lista vuota
+    Friend Shared Sub InviaFinoAllaFine(ByVal u As Utente, ByVal main As FRM_MAIN)
+        u.Rispondi(DialogResult.OK)
+        u.Rispondi(DialogResult.OK)
+        main.btnInvia.PerformClick()
+        u.Attendi(Function() main.LabelInfo.Text = "Pronto")
+        Assert.Equal("Invio files completato correttamente", u.Messaggi(1))
+        Assert.Empty(main.lsFiles.Items)
+    End Sub
+
     Friend Shared Function Inviato(ByVal file As String) As String
         Return Path.Combine(Utente.CartellaSito, "C001", "Backup", Path.GetFileName(file))
     End Function
@@ -64,19 +82,12 @@ Public Class InviaTests
     <Fact>
     Sub Invia_senza_WinRAR_manda_ogni_file_e_avvisa_il_supporto()
         Using u As New Utente()
-            Dim main As FRM_MAIN = u.Avvia()
             Dim files() As String = Utente.NuoviFiles(70000, 1500)
-            Aggiungi(u, main, files)
-            main.rbAcconsento.Checked = True
-            u.Rispondi(DialogResult.OK)
-            u.Rispondi(DialogResult.OK)
+            Dim main As FRM_MAIN = Pronto(u, files)
 
-            main.btnInvia.PerformClick()
-            u.Attendi(Function() main.LabelInfo.Text = "Pronto")
+            InviaFinoAllaFine(u, main)
 
             Assert.Contains("non è stata rilevata la presenza di WinRar", u.Messaggi(0))
-            Assert.Equal("Invio files completato correttamente", u.Messaggi(1))
-            Assert.Empty(main.lsFiles.Items)
             Assert.True(main.btnInvia.Enabled AndAlso main.btnRimuovi.Enabled AndAlso main.btnSfoglia.Enabled)
             Dim mail As List(Of String) = u.Posta("SITO E-SHARE - Upload File")
             For Each f As String In files
@@ -92,10 +103,8 @@ Public Class InviaTests
     <Fact>
     Sub Invia_annullato_non_manda_nulla()
         Using u As New Utente()
-            Dim main As FRM_MAIN = u.Avvia()
             Dim files() As String = Utente.NuoviFiles(100)
-            Aggiungi(u, main, files)
-            main.rbAcconsento.Checked = True
+            Dim main As FRM_MAIN = Pronto(u, files)
             u.Rispondi(DialogResult.Cancel)
 
             main.btnInvia.PerformClick()

@@ -19,19 +19,12 @@ Public Class WinRarTests
     <Fact>
     Sub Invia_con_WinRAR_manda_un_solo_archivio()
         Using u As New Utente()
-            Dim main As FRM_MAIN = u.Avvia()
             Dim files() As String = Utente.NuoviFiles(3000, 40000)
-            InviaTests.Aggiungi(u, main, files)
-            main.rbAcconsento.Checked = True
-            u.Rispondi(DialogResult.OK)
-            u.Rispondi(DialogResult.OK)
+            Dim main As FRM_MAIN = InviaTests.Pronto(u, files)
 
-            main.btnInvia.PerformClick()
-            u.Attendi(Function() main.LabelInfo.Text = "Pronto")
+            InviaTests.InviaFinoAllaFine(u, main)
 
             Assert.Contains("è stata rilevata la presenza di Winrar", u.Messaggi(0))
-            Assert.Equal("Invio files completato correttamente", u.Messaggi(1))
-            Assert.Empty(main.lsFiles.Items)
             Dim archivio As String = ArchiviInviati(u).Single()
             Assert.False(File.Exists(Path.Combine(Path.GetTempPath(), Path.GetFileName(archivio))))
             Using zip As ZipArchive = New ZipArchive(File.OpenRead(archivio))
@@ -48,11 +41,9 @@ Public Class WinRarTests
     <Fact>
     Sub Archivio_non_creato_chiede_e_No_non_manda_nulla()
         Using u As New Utente()
-            Dim main As FRM_MAIN = u.Avvia()
             Dim files() As String = Utente.NuoviFiles(100)
-            InviaTests.Aggiungi(u, main, files)
+            Dim main As FRM_MAIN = InviaTests.Pronto(u, files)
             File.Delete(files(0))
-            main.rbAcconsento.Checked = True
             u.Rispondi(DialogResult.OK)
             u.Rispondi(DialogResult.No)
 
