@@ -133,6 +133,9 @@ Public Class FRM_MAIN
 
             If WinRarEsiste = True Then
                 If MsgBox("Nel computer è stata rilevata la presenza di Winrar, partirà ora la creazione automatica del file compresso, non chiudere nessuna maschera durante l'operazione." + vbCrLf + "Per continuare premere OK", MsgBoxStyle.OkCancel, "Conferma") = MsgBoxResult.Cancel Then
+                    btnInvia.Enabled = True
+                    btnRimuovi.Enabled = True
+                    btnSfoglia.Enabled = True
                     Exit Sub
                 Else
                     'Creazione file compresso da inviare
@@ -141,6 +144,9 @@ Public Class FRM_MAIN
 
                     If newfile = "" Or File.Exists(newfile) = False Then
                         If MsgBox("Ci sono stati problemi nella creazione del file compresso da inviare, inviare i files senza comprimerli, così come sono?", MsgBoxStyle.YesNo, "Attenzione") <> MsgBoxResult.Yes Then
+                            btnInvia.Enabled = True
+                            btnRimuovi.Enabled = True
+                            btnSfoglia.Enabled = True
                             Exit Sub
                         End If
                     Else
@@ -156,19 +162,29 @@ Public Class FRM_MAIN
 
             Else
                 If MsgBox("Nel computer non è stata rilevata la presenza di WinRar, verrà inviato un file alla volta senza comprimerlo, il procedimento potrebbe impiegare più tempo." & vbCrLf & "Premere OK per continuare", MsgBoxStyle.OkCancel, "Conferma") = MsgBoxResult.Cancel Then
+                    btnInvia.Enabled = True
+                    btnRimuovi.Enabled = True
+                    btnSfoglia.Enabled = True
                     Exit Sub
                 End If
             End If
 
-            For i As Integer = 0 To lsFiles.Items.Count - 1
-                LabelInfo.Text = "Invio file " + Path.GetFileName(lsFiles.Items(i).SubItems(2).Text) + " in corso.."
-                Dim filepath As String = lsFiles.Items(i).SubItems(2).Text
+            For Each voce As ListViewItem In New ArrayList(lsFiles.Items)
+                LabelInfo.Text = "Invio file " + Path.GetFileName(voce.SubItems(2).Text) + " in corso.."
+                Dim filepath As String = voce.SubItems(2).Text
                 If File.Exists(filepath) = True Then
                     UploadFile(filepath)
                 Else
+                    EliminaFile(filepath)
                     MsgBox("Impossibile inviare il file, controllare che sia accessibile e non bloccato", MsgBoxStyle.Exclamation, "Attenzione")
                 End If
             Next
+            If lsFiles.Items.Count = 0 Then
+                btnInvia.Enabled = True
+                btnRimuovi.Enabled = True
+                btnSfoglia.Enabled = True
+                LabelInfo.Text = "Pronto"
+            End If
         Catch ex As Exception
             LabelInfo.Text = "Operazione interrotta"
             GeneratoErrore("Invia", ex, True)
@@ -176,6 +192,7 @@ Public Class FRM_MAIN
     End Sub
     Private Sub wc_UploadFileCompleted(ByVal sender As Object, ByVal e As System.Net.UploadFileCompletedEventArgs)
         Try
+            If e.Error IsNot Nothing Then Throw e.Error
             InviaMailConferma(CStr(e.UserState))
             If WinRarEsiste = True AndAlso CStr(e.UserState).StartsWith(Path.GetTempPath() + "\backup") Then
                 Try
@@ -205,8 +222,11 @@ Public Class FRM_MAIN
                 ProgressBar1.Value = 0
             End If
         Catch ex As Exception
-            'Upload completato, stoppa thread attesa e aggiorna label
+            'Upload non riuscito, stoppa thread attesa e riabilita i pulsanti
             stopWait = True
+            btnInvia.Enabled = True
+            btnRimuovi.Enabled = True
+            btnSfoglia.Enabled = True
             GeneratoErrore("wc_UploadDataCompleted", ex, True)
         End Try
     End Sub
@@ -224,7 +244,7 @@ Public Class FRM_MAIN
     Private Sub UploadFile(ByVal file As String)
         'Esegue l'upload del file sul server tramite HTTP
         Try
-            Dim destination As String = "http://e-share.contoso.example/Upload.aspx?percorso=orig_files\" + m_codiceCliente + "\Backup\" + Path.GetFileName(file) + "&codAnagra=" + m_codiceCliente
+            Dim destination As String = "http://e-share.contoso.example/Upload.aspx?percorso=orig_files\" + m_codiceCliente + "\Backup\" + Uri.EscapeDataString(Path.GetFileName(file)) + "&codAnagra=" + m_codiceCliente
             Dim wc As New WebClient
 
             AddHandler wc.UploadProgressChanged, AddressOf wc_UploadProgressChanged

@@ -83,6 +83,10 @@ Public Class InviaTests
     Sub Invia_senza_WinRAR_manda_ogni_file_e_avvisa_il_supporto()
         Using u As New Utente()
             Dim files() As String = Utente.NuoviFiles(70000, 1500)
+            'Un nome con "&", "#" e "+" giunge intero al sito
+            Dim nomeSpeciale As String = Path.Combine(Path.GetDirectoryName(files(1)), "Rossi & Figli #1+.dat")
+            File.Move(files(1), nomeSpeciale)
+            files(1) = nomeSpeciale
             Dim main As FRM_MAIN = Pronto(u, files)
 
             InviaFinoAllaFine(u, main)
@@ -112,6 +116,53 @@ Public Class InviaTests
             Assert.Single(u.Messaggi)
             Assert.Single(main.lsFiles.Items)
             Assert.False(File.Exists(Inviato(files(0))))
+            Assert.True(main.btnInvia.Enabled AndAlso main.btnRimuovi.Enabled AndAlso main.btnSfoglia.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Invio_non_riuscito_segnala_l_errore_e_lascia_il_file_in_lista()
+        Using u As New Utente()
+            Dim files() As String = Utente.NuoviFiles(100)
+            'Il sito non può scrivere il file: al suo posto c'è una cartella
+            Directory.CreateDirectory(Inviato(files(0)))
+            Try
+                Dim main As FRM_MAIN = Pronto(u, files)
+                u.Rispondi(DialogResult.OK)
+                u.Rispondi(DialogResult.OK)
+
+                main.btnInvia.PerformClick()
+                u.Attendi(Function() u.Messaggi.Count = 2)
+
+                Assert.StartsWith("wc_UploadDataCompleted; Errore: ", u.Messaggi(1))
+                Assert.Single(main.lsFiles.Items)
+                Assert.True(main.btnInvia.Enabled AndAlso main.btnRimuovi.Enabled AndAlso main.btnSfoglia.Enabled)
+                Assert.Empty(u.Posta("SITO E-SHARE - Upload File"))
+                Assert.Single(u.Posta("INVIA ARCHIVI ERRORE: wc_UploadDataCompleted"))
+            Finally
+                Directory.Delete(Inviato(files(0)))
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Invia_con_un_file_mancante_manda_gli_altri()
+        Using u As New Utente()
+            Dim files() As String = Utente.NuoviFiles(100, 200, 300)
+            Dim main As FRM_MAIN = Pronto(u, files)
+            File.Delete(files(1))
+            u.Rispondi(DialogResult.OK)
+            u.Rispondi(DialogResult.OK)
+            u.Rispondi(DialogResult.OK)
+
+            main.btnInvia.PerformClick()
+            u.Attendi(Function() main.LabelInfo.Text = "Pronto")
+
+            Assert.StartsWith("Impossibile inviare il file", u.Messaggi(1))
+            Assert.Equal("Invio files completato correttamente", u.Messaggi(2))
+            Assert.Empty(main.lsFiles.Items)
+            Assert.True(File.Exists(Inviato(files(0))) AndAlso File.Exists(Inviato(files(2))))
+            Assert.True(main.btnInvia.Enabled AndAlso main.btnRimuovi.Enabled AndAlso main.btnSfoglia.Enabled)
         End Using
     End Sub
 

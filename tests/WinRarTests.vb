@@ -52,6 +52,7 @@ Public Class WinRarTests
             Assert.StartsWith("Ci sono stati problemi nella creazione del file compresso", u.Messaggi(1))
             Assert.Empty(ArchiviInviati(u))
             Assert.False(File.Exists(InviaTests.Inviato(files(0))))
+            Assert.True(main.btnInvia.Enabled AndAlso main.btnRimuovi.Enabled AndAlso main.btnSfoglia.Enabled)
         End Using
     End Sub
 
