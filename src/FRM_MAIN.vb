@@ -46,7 +46,7 @@ Public Class FRM_MAIN
         End Set
     End Property
     Private m_connection As String
-    Dim sector As Integer = 1
+    Dim avanzamento As Integer = 1
     Private stopWait As Boolean = False
 
 
@@ -77,7 +77,7 @@ Public Class FRM_MAIN
         Try
 
 
-            Dim ms As New AggWaitDelegate(AddressOf AggWait)
+            Dim aggiorna As New AggWaitDelegate(AddressOf AggWait)
 
             While True
 
@@ -85,17 +85,16 @@ Public Class FRM_MAIN
                     Exit While
                 End If
 
-                If sector < 100 Then
-                    sector += 1
+                If avanzamento < 100 Then
+                    avanzamento += 1
                 Else
-                    sector = 0
+                    avanzamento = 0
                 End If
                 Thread.Sleep(200)
-                Me.Invoke(ms, sector)
+                Me.Invoke(aggiorna, avanzamento)
             End While
-            Dim ms1 As New AggWaitDelegate(AddressOf AggWait)
 
-            Me.Invoke(ms1, 0)
+            Me.Invoke(aggiorna, 0)
 
         Catch ex As Exception
             'Non mostrare nessuna notifica 
