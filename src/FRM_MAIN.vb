@@ -463,25 +463,25 @@ rep:            For x = 0 To lsFiles.SelectedItems.Count - 1
             GeneratoErrore("Rimuovi", ex, True)
         End Try
     End Sub
-    Private Sub GeneratoErrore(ByVal subName As String, ByVal expers As Exception, ByVal mostra As Boolean)
+    Private Sub GeneratoErrore(ByVal subName As String, ByVal errore As Exception, ByVal mostra As Boolean)
 
         Try
 
 
             If mostra = True Then
-                MsgBox(subName + "; Errore: " + expers.Message, MsgBoxStyle.Critical, "Errore")
+                MsgBox(subName + "; Errore: " + errore.Message, MsgBoxStyle.Critical, "Errore")
             End If
 
-            Dim se As New System.Net.Mail.MailMessage()
-            se.Body = "Strumento di invio archivi e files del sito E-Share" + "<br />E' stato generato un'errore durante l'invio a Contoso:<br />" + "<br />Ragione Soc. " + m_ragioneSociale + "<br />" + "Computer: " & My.Computer.Name & "<br />" + "Utente: " & My.User.Name & "<br />Routine: " + subName + "<br />Errore: " + expers.Message + "<br />" + "Messaggio completo: " + "<br />" + expers.ToString
-            se.BodyEncoding = System.Text.Encoding.UTF8
-            se.IsBodyHtml = True
-            se.Subject = "INVIA ARCHIVI ERRORE: " + subName
-            se.SubjectEncoding = System.Text.Encoding.UTF8
-            se.From = New System.Net.Mail.MailAddress("supporto@contoso.example", "Invia Archivi")
-            se.To.Add("supporto@contoso.example")
+            Dim mail As New System.Net.Mail.MailMessage()
+            mail.Body = "Strumento di invio archivi e files del sito E-Share" + "<br />E' stato generato un'errore durante l'invio a Contoso:<br />" + "<br />Ragione Soc. " + m_ragioneSociale + "<br />" + "Computer: " & My.Computer.Name & "<br />" + "Utente: " & My.User.Name & "<br />Routine: " + subName + "<br />Errore: " + errore.Message + "<br />" + "Messaggio completo: " + "<br />" + errore.ToString
+            mail.BodyEncoding = System.Text.Encoding.UTF8
+            mail.IsBodyHtml = True
+            mail.Subject = "INVIA ARCHIVI ERRORE: " + subName
+            mail.SubjectEncoding = System.Text.Encoding.UTF8
+            mail.From = New System.Net.Mail.MailAddress("supporto@contoso.example", "Invia Archivi")
+            mail.To.Add("supporto@contoso.example")
             Dim smtp As New System.Net.Mail.SmtpClient("mail2.contoso.example", 25)
-            smtp.Send(se)
+            smtp.Send(mail)
         Catch ex As Exception
         End Try
 
