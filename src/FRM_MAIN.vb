@@ -57,7 +57,7 @@ Public Class FRM_MAIN
             If (l.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
                 Me.m_codiceCliente = l.CodiceCliente
                 Me.m_ragioneSociale = l.RagioneSociale
-                Me.m_CartellaBackup = l.Cartellabackup
+                Me.m_CartellaBackup = l.CartellaBackup
                 Me.m_connection = l.ConnectionString
 
                 Me.LabelTitolo.Text = "Benvenuto " + Me.m_ragioneSociale + "! " + Me.LabelTitolo.Text

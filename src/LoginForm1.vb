@@ -15,7 +15,7 @@ Public Class LoginForm1
     End Property
     Private m_ragioneSociale As String
 
-    ReadOnly Property Cartellabackup() As String
+    ReadOnly Property CartellaBackup() As String
         Get
             Return m_CartellaBackup
         End Get
